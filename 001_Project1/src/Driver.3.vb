@@ -6,7 +6,7 @@ Partial Friend Class Driver
 	''' values are loaded. The list entries do not depend on any setting, so the two steps share no
 	''' state.
 	''' </summary>
-	Private Sub Driver_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Driver_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         'Setup transaction suggestions
         comboTest.Items.Add("Credit Card Authorization")
@@ -206,7 +206,7 @@ Partial Friend Class Driver
     ''' after End runs, and no further close events on other open forms fire. Any save or cleanup
     ''' placed below End, or left to another form's close event, is lost.
     ''' </summary>
-    Private Sub Driver_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Driver_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
 
         ' Values the user changed during the session are written back to the user's settings here.
         ' If this call throws, End is never reached and the application stays running.
@@ -219,7 +219,7 @@ Partial Friend Class Driver
 
     End Sub
 
-    Private Sub btnLoadTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadTest.Click
         ' The load-test form gets this form as a constructor argument. It is shown modally with
         ' this form as owner, so this handler does not return until that dialog is closed.
         Dim f As New LoadTest(Me)

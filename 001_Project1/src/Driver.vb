@@ -2,6 +2,11 @@ Partial Friend Class Driver
 	Inherits System.Windows.Forms.Form
 
 #Region "Windows Form Designer generated code"
+	Public Sub New()
+		MyBase.New()
+		'This call is required by the Windows Form Designer.
+		InitializeComponent()
+	End Sub
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.components = New System.ComponentModel.Container
 		Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)

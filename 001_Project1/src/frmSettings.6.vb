@@ -31,7 +31,7 @@ Partial Friend Class frmSettings
 	''' Copies every field back into the stored settings, then saves. Only a CheckState of exactly 1
 	''' (Checked) counts as True; Indeterminate (2) becomes False.
 	''' </summary>
-	Public Sub ApplyButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Public Sub ApplyButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ApplyButton.Click
 		If chbUseTransactionType.CheckState = 1 Then
 			useTransactionType = True
 		Else
@@ -250,7 +250,7 @@ Partial Friend Class frmSettings
 	''' Cancel hides the form and then reloads every control from the stored values, discarding
 	''' unapplied edits so the next show starts from the saved state.
 	''' </summary>
-	Private Sub CancelButton_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub CancelButton_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CancelButton_Renamed.Click
 		Me.Hide()
 		frmSettings_Load(Me, New System.EventArgs())
 	End Sub
@@ -262,7 +262,7 @@ Partial Friend Class frmSettings
 	''' <summary>
 	''' Fills the field only. The value is not stored until Apply or OK runs.
 	''' </summary>
-	Private Sub CopyTxRefNum_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub CopyTxRefNum_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CopyTxRefNum.Click
 		txtTxRefNum.Text = TxRefNumHold
 	End Sub
 	
@@ -270,7 +270,7 @@ Partial Friend Class frmSettings
 	''' Called again on every Cancel, so the list setup is guarded by Items.Count = 0 to avoid
 	''' adding duplicate entries on each reload.
 	''' </summary>
-	Private Sub frmSettings_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub frmSettings_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
 		If cmbCrudOperations.Items.Count = 0 Then
 			cmbCrudOperations.Items.Add("C")
@@ -476,7 +476,7 @@ Partial Friend Class frmSettings
 	''' <summary>
 	''' Apply runs before Hide, so the values are saved even though the form only hides.
 	''' </summary>
-	Private Sub OKButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OKButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OKButton.Click
 		ApplyButton_Click(ApplyButton, New System.EventArgs())
 		Me.Hide()
 	End Sub
