@@ -1,5 +1,6 @@
 ' Stand-in for the payment gateway, which can't be had here. It answers each request from the
-' request itself; the load test calls Process from several threads at once.
+' request itself and from the profiles and FlexCache cards it keeps (Profiles, FlexCache); the
+' load test calls Process from several threads at once.
 Friend Module Gateway
     ''' <summary>
     ''' The fields each request type needs besides MerchantID, in the order they are checked.
@@ -26,6 +27,29 @@ Friend Module Gateway
         answers("CAVVRespCode") = If(Field(request, "CAVV") <> "" OrElse Field(request, "MCAAV") <> "", "Y", "")
 
         Dim reason As String = Failure(requestType, request)
+        If reason Is Nothing Then
+            Select Case requestType
+                Case "Profile"
+                    reason = Profiles.Process(request, answers)
+                Case "FlexCache"
+                    reason = FlexCache.Process(request, answers)
+                Case "FlexCacheBatch"
+                    reason = FlexCache.ActivateBatch(request, answers)
+                Case "FlexCacheCapture"
+                    FlexCache.AutoAuthorize(request, answers)
+            End Select
+        End If
+
+        If requestType = "Profile" Then
+            answers("CustomerProfileAction") = Field(request, "profileCRUDAction")
+            answers("ProfileProcStatus") = If(reason Is Nothing, "0", "1")
+            answers("CustomerProfileMessage") = If(reason, "Profile Request Processed")
+        ElseIf Field(request, "customerRefNum") <> "" Then
+            ' Any other request that names a profile is told whether that profile exists.
+            answers("CustomerProfileAction") = "R"
+            answers("ProfileProcStatus") = If(Profiles.Exists(Field(request, "customerRefNum")), "0", "1")
+        End If
+
         If reason IsNot Nothing Then
             answers("Status") = "1"
             answers("Message") = reason
@@ -132,18 +156,18 @@ Friend Module Gateway
         Return sum Mod 10 = 0
     End Function
 
-    Private Function IsDigits(ByVal text As String) As Boolean
+    Friend Function IsDigits(ByVal text As String) As Boolean
         For Each c As Char In text
             If c < "0"c OrElse c > "9"c Then Return False
         Next
         Return True
     End Function
 
-    Private Function NewReference() As String
+    Friend Function NewReference() As String
         Return Guid.NewGuid().ToString("N").ToUpperInvariant()
     End Function
 
-    Private Function Field(ByVal request As Dictionary(Of String, String), ByVal name As String) As String
+    Friend Function Field(ByVal request As Dictionary(Of String, String), ByVal name As String) As String
         Dim value As String = Nothing
         If request.TryGetValue(name, value) Then Return value
         Return ""
