@@ -251,6 +251,8 @@ Partial Friend Class frmSettings
 	''' unapplied edits so the next show starts from the saved state.
 	''' </summary>
 	Private Sub CancelButton_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CancelButton_Renamed.Click
+		' DialogResult ends ShowDialog; under Mono, Hide alone leaves the main window disabled.
+		Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
 		Me.Hide()
 		frmSettings_Load(Me, New System.EventArgs())
 	End Sub
@@ -478,6 +480,7 @@ Partial Friend Class frmSettings
 	''' </summary>
 	Private Sub OKButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OKButton.Click
 		ApplyButton_Click(ApplyButton, New System.EventArgs())
+		Me.DialogResult = System.Windows.Forms.DialogResult.OK
 		Me.Hide()
 	End Sub
 End Class

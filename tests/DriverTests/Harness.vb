@@ -38,8 +38,8 @@ Friend Module Harness
     End Sub
 
     ''' <summary>
-    ''' Presses Settings, runs action in the open dialog, and hides the dialog if action left it
-    ''' open. What action throws is thrown here.
+    ''' Presses Settings, runs action in the open dialog, and closes the dialog as its title bar
+    ''' would if action left it open. What action throws is thrown here.
     ''' </summary>
     Sub InSettings(ByVal d As Driver, ByVal action As Action(Of frmSettings))
         Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
@@ -51,7 +51,7 @@ Friend Module Harness
                 Catch ex As Exception
                     failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                 End Try
-                frmSettings.DefInstance.Hide()
+                If frmSettings.DefInstance.Visible Then frmSettings.DefInstance.Close()
             End Sub))
         d.cmdSettings.PerformClick()
         If failure IsNot Nothing Then failure.Throw()
