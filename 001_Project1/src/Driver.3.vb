@@ -64,7 +64,7 @@ Partial Friend Class Driver
         ' CurrencyCode and CurrencyExp default to the strings "840" and "2". They are passed as
         ' text, not numbers.
         frmSettings.DefInstance.currencyCode = GetSetting("Dorvelio SDK", "vbDriver", "CurrencyCode", "840")
-        frmSettings.DefInstance.currencyExp = GetSetting("Dorvelio SDK", "vbDriver", "CurrencyExp", "2")
+        frmSettings.DefInstance.currencyExp = GetSetting("Dorvelio SDK", "vbDriver", "CurrencyExponent", "2")
         frmSettings.DefInstance.TerminalID = GetSetting("Dorvelio SDK", "vbDriver", "TerminalID", "840")
         frmSettings.DefInstance.useCurrencyCode = GetSetting("Dorvelio SDK", "vbDriver", "useCurrencyCode", False)
         frmSettings.DefInstance.useTransactionType = GetSetting("Dorvelio SDK", "vbDriver", "useTransactionType", False)
@@ -121,11 +121,11 @@ Partial Friend Class Driver
         frmSettings.DefInstance.profileCRUDAction = GetSetting("Dorvelio SDK", "vbDriver", "profileCRUDAction", "")
         frmSettings.DefInstance.customerProfileOrderInd = GetSetting("Dorvelio SDK", "vbDriver", "customerProfileOrderInd", "")
         frmSettings.DefInstance.customerProfileOverrideInd = GetSetting("Dorvelio SDK", "vbDriver", "customerProfileOverrideInd", "")
-        ' The stored value is found by the key string, not the property name. Registry value names
-        ' ignore case, so "CustomerRefNum" here and "accountType" further down still match keys
-        ' that differ only in capitals. Renaming a key string here makes this read return its
-        ' default from then on.
-        frmSettings.DefInstance.customerRefNum = GetSetting("Dorvelio SDK", "vbDriver", "CustomerRefNum", "")
+        ' The stored value is found by the key string, not the property name, and with its
+        ' capitals: Mono's settings store tells "CustomerRefNum" from "customerRefNum". Each key
+        ' here must be written as Registry_Save writes it. Renaming a key string here makes this
+        ' read return its default from then on.
+        frmSettings.DefInstance.customerRefNum = GetSetting("Dorvelio SDK", "vbDriver", "customerRefNum", "")
         frmSettings.DefInstance.Email = GetSetting("Dorvelio SDK", "vbDriver", "Email", "")
         frmSettings.DefInstance.Phone = GetSetting("Dorvelio SDK", "vbDriver", "Phone", "")
         frmSettings.DefInstance.customerAccountType = GetSetting("Dorvelio SDK", "vbDriver", "customerAccountType", "")

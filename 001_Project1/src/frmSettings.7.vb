@@ -58,12 +58,13 @@ Partial Friend Class frmSettings
 		SaveSetting("Dorvelio SDK", "vbDriver", "CAVV", CAVV)
 		SaveSetting("Dorvelio SDK", "vbDriver", "MCAAV", MCAAV)
         SaveSetting("Dorvelio SDK", "vbDriver", "SendPC2ForCapture", CStr(SendPC2ForCapture))
+        SaveSetting("Dorvelio SDK", "vbDriver", "AutoIncrementOrderID", CStr(AutoIncrementOrderID))
         SaveSetting("Dorvelio SDK", "vbDriver", "Email", Email)
         SaveSetting("Dorvelio SDK", "vbDriver", "Phone", Phone)
 
-		' Key case varies ("industryType" against the field IndustryType). Registry value names
-		' are case-insensitive, so reading "IndustryType" finds the same value; two keys that
-		' differ only in case would overwrite each other.
+		' Key case varies ("industryType" against the field IndustryType). A loader must read each
+		' key with the same capitals: Mono's settings store, unlike the Windows registry, tells
+		' "IndustryType" from "industryType".
 		SaveSetting("Dorvelio SDK", "vbDriver", "industryType", IndustryType)
 		SaveSetting("Dorvelio SDK", "vbDriver", "messageType", MessageType)
 		SaveSetting("Dorvelio SDK", "vbDriver", "AMEXTranAdvAddn1", AMEXTranAdvAddn1)

@@ -33,4 +33,28 @@ Public Class SettingsTests
                           Assert.Equal(d.txtTxRefNum.Text, f.txtTxRefNum.Text)
                       End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SettingsSavedOnCloseComeBackOnTheNextStart()
+        Dim d As Driver = OpenDriver()
+        InSettings(d, Sub(f)
+                          f.txtMerchantID.Text = "M77"
+                          f.txtCurrencyExp.Text = "3"
+                          f.txtCustomerRefNum.Text = "CUST77"
+                          f.chbAutoIncrementOrderID.Checked = True
+                          f.OKButton.PerformClick()
+                      End Sub)
+        Go(d, "Credit Card Authorization")
+        ' Saved as Driver_Closed saves before it ends the program.
+        frmSettings.DefInstance.Registry_Save()
+
+        d = StartDriver()
+        InSettings(d, Sub(f)
+                          Assert.Equal("M77", f.txtMerchantID.Text)
+                          Assert.Equal("3", f.txtCurrencyExp.Text)
+                          Assert.Equal("CUST77", f.txtCustomerRefNum.Text)
+                          Assert.True(f.chbAutoIncrementOrderID.Checked)
+                          Assert.Equal("10001", f.txtOrderID.Text)
+                      End Sub)
+    End Sub
 End Class
