@@ -64,16 +64,18 @@ Friend Module FlexCache
         If Not IsDigits(start) Then Return "startAccountNumber must be digits only"
         If Not IsDigits(count) Then Return "activationCount must be digits only"
 
+        Dim first As Decimal = Decimal.Parse(start)
+        Dim amount As Decimal = AmountOf(request)
         Dim activated As Integer = 0
         answers("BatchFailedAcctNum") = ""
         SyncLock Cards
             For i As Integer = 0 To CInt(count) - 1
-                Dim number As String = (Decimal.Parse(start) + i).ToString().PadLeft(start.Length, "0"c)
+                Dim number As String = (first + i).ToString().PadLeft(start.Length, "0"c)
                 Dim card As Card = Nothing
                 If Cards.TryGetValue(number, card) AndAlso card.Active Then
                     If answers("BatchFailedAcctNum") = "" Then answers("BatchFailedAcctNum") = number
                 Else
-                    Cards(number) = New Card With {.Active = True, .Balance = AmountOf(request)}
+                    Cards(number) = New Card With {.Active = True, .Balance = amount}
                     activated += 1
                 End If
             Next

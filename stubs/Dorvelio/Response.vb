@@ -32,9 +32,7 @@ Public Class Response
     End Sub
 
     Private Function Answer(ByVal name As String) As String
-        Dim value As String = Nothing
-        If m_answers.TryGetValue(name, value) Then Return value
-        Return ""
+        Return Gateway.Field(m_answers, name)
     End Function
 
     ''' <summary>
@@ -42,9 +40,8 @@ Public Class Response
     ''' </summary>
     Default Public ReadOnly Property Item(ByVal field As String) As String
         Get
-            Dim value As String = Nothing
-            If m_answers.TryGetValue(field, value) OrElse m_request.TryGetValue(field, value) Then Return value
-            Return ""
+            If m_answers.ContainsKey(field) Then Return m_answers(field)
+            Return Gateway.Field(m_request, field)
         End Get
     End Property
 End Class

@@ -13,9 +13,7 @@ Public Class Transaction
     ''' </summary>
     Default Public Property Item(ByVal field As String) As String
         Get
-            Dim value As String = Nothing
-            If m_fields.TryGetValue(field, value) Then Return value
-            Return ""
+            Return Gateway.Field(m_fields, field)
         End Get
         Set(ByVal value As String)
             m_fields(field) = If(value, "")
