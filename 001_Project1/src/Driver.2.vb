@@ -138,7 +138,9 @@ Partial Friend Class Driver
 	End Function
 
     ''' <summary>
-    ''' A new request of the given type with the ORDER fields of ../shared/requests.md set.
+    ''' A new request of the given type with the order fields that each sale sends: merchant, BIN,
+    ''' terminal, order ID, amount, industry and message type; also the currency code and exponent,
+    ''' the transaction type, the trace number and the profile fields when their boxes are ticked.
     ''' </summary>
     Private Function newOrder(ByVal requestType As String) As Dorvelio.Transaction
         Dim trans As New Dorvelio.Transaction(requestType)
@@ -166,7 +168,7 @@ Partial Friend Class Driver
     End Function
 
     ''' <summary>
-    ''' A new request of the given type with the REF fields set.
+    ''' A new request of the given type with the merchant ID, BIN, terminal ID, order ID and TxRefNum set.
     ''' </summary>
     Private Function newRef(ByVal requestType As String) As Dorvelio.Transaction
         Dim trans As New Dorvelio.Transaction(requestType)

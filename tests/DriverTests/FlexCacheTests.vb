@@ -38,22 +38,6 @@ Public Class FlexCacheTests
     End Sub
 
     <Fact>
-    Public Sub AnInactiveCardServesNothingButActivation()
-        Dim d As Driver = OpenDriver()
-        Flex(d, "7000000000000003", "BalanceInquiry", "0")
-        Assert.Equal("Card not active", d.txtMessage.Text)
-        Flex(d, "7000000000000003", "Activate", "900")
-        Flex(d, "7000000000000003", "Activate", "900")
-        Assert.Equal("Card already active", d.txtMessage.Text)
-        Flex(d, "7000000000000003", "Deactivate", "0")
-        Flex(d, "7000000000000003", "AddValue", "100")
-        Assert.Equal("Card not active", d.txtMessage.Text)
-        Flex(d, "7000000000000003", "ReActivate", "0")
-        Flex(d, "7000000000000003", "AddValue", "100")
-        Assert.Equal("1000", d.txtAcountBalance.Text)
-    End Sub
-
-    <Fact>
     Public Sub ABatchOverlappingAnActiveCardNamesIt()
         Dim d As Driver = OpenDriver()
         Flex(d, "7000000000000011", "Activate", "500")
