@@ -397,6 +397,11 @@ Partial Friend Class frmSettings
 		txtTaxInd.Text = TaxInd
 		txtTax.Text = Tax
 		txtPCOrderNum.Text = PCOrderNum
+		txtPCDestName.Text = PCDestName
+		txtPCDestAddress1.Text = PCDestAddress1
+		txtPCDestAddress2.Text = PCDestAddress2
+		txtPCDestCity.Text = PCDestCity
+		txtPCDestState.Text = PCDestState
 		txtPCDestZip.Text = PCDestZip
 		txtAuthCode.Text = AuthCode
 		txtStartDate.Text = StartDate

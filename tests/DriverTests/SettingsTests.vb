@@ -17,11 +17,26 @@ Public Class SettingsTests
         Dim d As Driver = OpenDriver()
         InSettings(d, Sub(f)
                           f.txtMerchantID.Text = "M42"
+                          f.txtPCDestName.Text = "Edited"
                           f.CancelButton_Renamed.PerformClick()
                           Assert.False(f.Visible)
                       End Sub)
         Assert.Equal("YOUR_MERCHANT_ID", frmSettings.DefInstance.MerchantID)
         Assert.Equal("YOUR_MERCHANT_ID", frmSettings.DefInstance.txtMerchantID.Text)
+        Assert.Equal("33615", frmSettings.DefInstance.txtPCDestName.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OKKeepsTheStoredValuesOfBoxesLeftAlone()
+        Dim d As Driver = OpenDriver()
+        InSettings(d, Sub(f) f.OKButton.PerformClick())
+        With frmSettings.DefInstance
+            Assert.Equal("33615", .PCDestName)
+            Assert.Equal("33615", .PCDestAddress1)
+            Assert.Equal("33615", .PCDestAddress2)
+            Assert.Equal("33615", .PCDestCity)
+            Assert.Equal("33615", .PCDestState)
+        End With
     End Sub
 
     <Fact>
