@@ -11,6 +11,8 @@ Partial Class frmSettings
         Me.txtCardSecValInd = New System.Windows.Forms.TextBox
         Me.txtAccountNum = New System.Windows.Forms.TextBox
         Me.txtEmail = New System.Windows.Forms.TextBox
+        Me.Label119 = New System.Windows.Forms.Label
+        Me.txtCustomerPhone = New System.Windows.Forms.TextBox
         Me.chbAutoIncrementOrderID = New System.Windows.Forms.CheckBox
         Me.txtOrderID = New System.Windows.Forms.TextBox
         Me.txtTraceNumber = New System.Windows.Forms.TextBox
@@ -350,6 +352,25 @@ Partial Class frmSettings
         Me.txtEmail.Size = New System.Drawing.Size(153, 19)
         Me.txtEmail.TabIndex = 66
         Me.txtEmail.Text = ""
+        '
+        'Label119
+        '
+        Me.Label119.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label119.Location = New System.Drawing.Point(8, 300)
+        Me.Label119.Name = "Label119"
+        Me.Label119.Size = New System.Drawing.Size(41, 17)
+        Me.Label119.TabIndex = 107
+        Me.Label119.Text = "Phone"
+        '
+        'txtCustomerPhone
+        '
+        Me.txtCustomerPhone.AutoSize = False
+        Me.txtCustomerPhone.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCustomerPhone.Location = New System.Drawing.Point(104, 300)
+        Me.txtCustomerPhone.Name = "txtCustomerPhone"
+        Me.txtCustomerPhone.Size = New System.Drawing.Size(153, 19)
+        Me.txtCustomerPhone.TabIndex = 108
+        Me.txtCustomerPhone.Text = ""
         '
         'chbAutoIncrementOrderID
         '

@@ -353,6 +353,8 @@ Partial Friend Class frmSettings
         Me.pageMain.Controls.Add(Me.txtAmount)
         Me.pageMain.Controls.Add(Me.txtTxRefNum)
         Me.pageMain.Controls.Add(Me.txtEmail)
+        Me.pageMain.Controls.Add(Me.Label119)
+        Me.pageMain.Controls.Add(Me.txtCustomerPhone)
         Me.pageMain.Controls.Add(Me.txtShippingRef)
         Me.pageMain.Controls.Add(Me.txtMailOrderNum)
         Me.pageMain.Controls.Add(Me.CopyTxRefNum)

@@ -124,7 +124,7 @@ Partial Friend Class frmSettings
 		customerProfileOverrideInd = cmbCustomerProfileOrderOverrideIndicator.Text
 		profileCRUDAction = cmbCrudOperations.Text
 		Email = txtEmail.Text
-		Phone = txtPhone.Text
+		Phone = txtCustomerPhone.Text
 		customerAccountType = cmbCustomerAccountType.Text
 		flexAction = cmbFlexAction.Text
 		IndustryType = cmbIndustryType.Text
@@ -414,7 +414,7 @@ Partial Friend Class frmSettings
 		txtCAVV.Text = CAVV
 		txtMCAAV.Text = MCAAV
 		txtEmail.Text = Email
-		txtPhone.Text = Phone
+		txtCustomerPhone.Text = Phone
 		cmbIndustryType.Text = IndustryType
 		txtMessageType.Text = MessageType
 		txtAMEXTranAdvAddn1.Text = AMEXTranAdvAddn1

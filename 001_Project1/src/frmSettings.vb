@@ -54,6 +54,8 @@ Partial Friend Class frmSettings
     Friend WithEvents txtOrderID As System.Windows.Forms.TextBox
     Friend WithEvents chbAutoIncrementOrderID As System.Windows.Forms.CheckBox
     Friend WithEvents txtEmail As System.Windows.Forms.TextBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents txtCustomerPhone As System.Windows.Forms.TextBox
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents txtAccountNum As System.Windows.Forms.TextBox
     Friend WithEvents Label30 As System.Windows.Forms.Label

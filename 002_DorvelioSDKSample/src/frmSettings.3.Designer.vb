@@ -7,6 +7,8 @@ Partial Class frmSettings
 		Me.txtCardSecValInd = New System.Windows.Forms.TextBox
 		Me.txtAccountNum = New System.Windows.Forms.TextBox
 		Me.txtEmail = New System.Windows.Forms.TextBox
+		Me.Label119 = New System.Windows.Forms.Label
+		Me.txtCustomerPhone = New System.Windows.Forms.TextBox
 		Me.chbAutoIncrementOrderID = New System.Windows.Forms.CheckBox
 		Me.txtOrderID = New System.Windows.Forms.TextBox
 		Me.txtTraceNumber = New System.Windows.Forms.TextBox
@@ -331,6 +333,17 @@ Partial Class frmSettings
 		Me.txtEmail.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.txtEmail.Size = New System.Drawing.Size(153, 20)
 		Me.txtEmail.TabIndex = 66
+		Me.Label119.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label119.Location = New System.Drawing.Point(8, 300)
+		Me.Label119.Name = "Label119"
+		Me.Label119.Size = New System.Drawing.Size(41, 17)
+		Me.Label119.TabIndex = 107
+		Me.Label119.Text = "Phone"
+		Me.txtCustomerPhone.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.txtCustomerPhone.Location = New System.Drawing.Point(104, 300)
+		Me.txtCustomerPhone.Name = "txtCustomerPhone"
+		Me.txtCustomerPhone.Size = New System.Drawing.Size(153, 20)
+		Me.txtCustomerPhone.TabIndex = 108
 		Me.chbAutoIncrementOrderID.BackColor = System.Drawing.SystemColors.Control
 		Me.chbAutoIncrementOrderID.Cursor = System.Windows.Forms.Cursors.Default
 		Me.chbAutoIncrementOrderID.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

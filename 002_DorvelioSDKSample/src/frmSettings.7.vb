@@ -113,9 +113,7 @@ Partial Friend Class frmSettings
         'end profile values
         'begin auth only values
         Email = txtEmail.Text
-        ' txtPhoneNum is also read into AVSPhoneNum above, so after every Apply the two values
-        ' hold the same text.
-        Phone = txtPhoneNum.Text
+        Phone = txtCustomerPhone.Text
         'end auth only values
 
         customerAccountType = cmbCustomerAccountType.Text
@@ -422,10 +420,7 @@ Partial Friend Class frmSettings
 		txtCAVV.Text = CAVV
 		txtMCAAV.Text = MCAAV
         txtEmail.Text = Email
-        ' This overwrites the AVSPhoneNum text loaded into the same box a few lines up, so after
-        ' Load the box shows Phone. Apply then copies that one text into both AVSPhoneNum and
-        ' Phone.
-        txtPhoneNum.Text = Phone
+        txtCustomerPhone.Text = Phone
         cmbIndustryType.Text = IndustryType
         txtMessageType.Text = MessageType
         txtAMEXTranAdvAddn1.Text = AMEXTranAdvAddn1

@@ -32,6 +32,8 @@ Partial Class frmSettings
     Public WithEvents txtCardSecValInd As System.Windows.Forms.TextBox
 	Public WithEvents txtAccountNum As System.Windows.Forms.TextBox
 	Public WithEvents txtEmail As System.Windows.Forms.TextBox
+	Public WithEvents Label119 As System.Windows.Forms.Label
+	Public WithEvents txtCustomerPhone As System.Windows.Forms.TextBox
 	Public WithEvents chbAutoIncrementOrderID As System.Windows.Forms.CheckBox
 	Public WithEvents txtOrderID As System.Windows.Forms.TextBox
 	Public WithEvents txtTraceNumber As System.Windows.Forms.TextBox

@@ -27,10 +27,15 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub OKKeepsTheStoredValuesOfBoxesLeftAlone()
+    Public Sub OKKeepsEachStoredValueInItsOwnBox()
         Dim d As Driver = OpenDriver()
-        InSettings(d, Sub(f) f.OKButton.PerformClick())
+        InSettings(d, Sub(f)
+                          f.txtCustomerPhone.Text = "8135550000"
+                          f.OKButton.PerformClick()
+                      End Sub)
         With frmSettings.DefInstance
+            Assert.Equal("5555551212", .AVSPhoneNum)
+            Assert.Equal("8135550000", .Phone)
             Assert.Equal("33615", .PCDestName)
             Assert.Equal("33615", .PCDestAddress1)
             Assert.Equal("33615", .PCDestAddress2)
