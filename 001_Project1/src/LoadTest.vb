@@ -42,17 +42,30 @@ Friend Class LoadTest
     Private m_startTime As Date
     Private m_running As Boolean
     Private m_mainThread As Thread
+    ' Go reads the controls on the UI thread into these. The run's threads touch no control: they
+    ' hand their changes to the UI thread through m_ui.
+    Private m_ui As SynchronizationContext
+    Private m_threadCount As Integer
+    Private m_transactionCount As Integer
+    Private m_test As String
 
     Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
         Dim ts As New ThreadStart(AddressOf MainThread)
+        m_ui = SynchronizationContext.Current
+        m_threadCount = Convert.ToInt32(udThreads.Value)
+        m_transactionCount = Convert.ToInt32(udTransactions.Value)
+        m_test = m_driver.comboTest.Text
         m_mainThread = New Thread(ts)
         m_mainThread.Start()
     End Sub
 
     Private Sub MainThread()
-        btnDone.Enabled = False
-        btnGo.Enabled = False
-        btnCancel.Enabled = True
+        ' Post does not wait for the UI thread, so a Cancel that joins this thread cannot hang.
+        m_ui.Post(Sub(state)
+                      btnDone.Enabled = False
+                      btnGo.Enabled = False
+                      btnCancel.Enabled = True
+                  End Sub, Nothing)
         ' Reset for each run, so a second Go counts from zero.
         m_numTransactions = 0
         m_cancel = False
@@ -62,7 +75,7 @@ Friend Class LoadTest
         Dim i As Integer
         Dim t As Thread
         Dim arr As New ArrayList
-        For i = 1 To Convert.ToInt32(udThreads.Value)
+        For i = 1 To m_threadCount
             Dim ts As New ThreadStart(AddressOf RunThread)
             Dim worker As New Thread(ts)
             arr.Add(worker)
@@ -75,23 +88,25 @@ Friend Class LoadTest
 
         ' Every worker has been joined by now, so this last refresh shows the final count and
         ' time.
-        Timer1_Tick(Me, New System.EventArgs)
+        m_ui.Post(Sub(state)
+                      Timer1_Tick(Me, New System.EventArgs)
 
-        m_running = False
-        btnDone.Enabled = True
-        btnGo.Enabled = True
-        btnCancel.Enabled = False
+                      m_running = False
+                      btnDone.Enabled = True
+                      btnGo.Enabled = True
+                      btnCancel.Enabled = False
+                  End Sub, Nothing)
     End Sub
 
     Private Sub RunThread()
         Dim i As Integer
-        For i = 1 To Convert.ToInt32(udTransactions.Value)
+        For i = 1 To m_transactionCount
             ' Cancel is checked only before each transaction, so a request already inside Process
             ' finishes before the worker stops.
             If m_cancel Then
                 Exit For
             End If
-            Dim trans As Transaction = m_driver.createRequest(m_driver.comboTest.Text)
+            Dim trans As Transaction = m_driver.createRequest(m_test)
             Dim resp As Response = trans.Process
             IncTransactions()
         Next
@@ -117,8 +132,8 @@ Friend Class LoadTest
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If m_running Then
             Dim ts As TimeSpan = Date.Now.Subtract(m_startTime)
-            ' Whole seconds plus minutes, so 2 minutes 7 seconds shows 127.
-            txtElapsed.Text = (ts.Seconds + (ts.Minutes * 60)).ToString
+            ' Whole seconds of the run, so 1 hour 2 minutes 7 seconds shows 3727.
+            txtElapsed.Text = Math.Floor(ts.TotalSeconds).ToString
             txtTransactions.Text = m_numTransactions.ToString
         End If
 

@@ -44,6 +44,12 @@ Friend Class LoadTest
 	Dim m_running As Boolean
 
 	Dim m_mainThread As System.Threading.Thread
+	' Go reads the controls on the UI thread into these. The run's threads touch no control: they
+	' hand their changes to the UI thread through m_ui.
+	Dim m_ui As SynchronizationContext
+	Dim m_threadCount As Integer
+	Dim m_transactionCount As Integer
+	Dim m_test As String
 
 #End Region
 
@@ -53,6 +59,10 @@ Friend Class LoadTest
 		Dim start As System.Threading.ThreadStart
 
 		start = AddressOf MainThread
+		m_ui = SynchronizationContext.Current
+		m_threadCount = CType(Me.udThreads.Value, Integer)
+		m_transactionCount = CType(Me.udTransactions.Value, Integer)
+		m_test = m_driver.comboTest.Text
 		m_mainThread = New System.Threading.Thread(start)
 		m_mainThread.Start()
 	End Sub
@@ -68,8 +78,8 @@ Friend Class LoadTest
 			Dim current As DateTime = DateTime.Now()
 			Dim span As TimeSpan = current.Subtract(m_startTime)
 
-			' Whole seconds, e.g. a span of 1 minute 30 seconds shows 90.
-			txtElapsed.Text = (span.Seconds + (span.Minutes * 60)).ToString()
+			' Whole seconds, e.g. a span of 1 hour 1 minute 30 seconds shows 3690.
+			txtElapsed.Text = Math.Floor(span.TotalSeconds).ToString()
 			txtTransactions.Text = m_numTransactions.ToString()
 		End If
 
@@ -84,9 +94,12 @@ Friend Class LoadTest
 #Region "Private Methods"
 
 	Private Sub MainThread()
-		btnDone.Enabled = False
-		btnGo.Enabled = False
-		btnCancel.Enabled = True
+		' Post does not wait for the UI thread, so a Cancel that joins this thread cannot hang.
+		m_ui.Post(Sub(state)
+				btnDone.Enabled = False
+				btnGo.Enabled = False
+				btnCancel.Enabled = True
+			End Sub, Nothing)
 
 		' Both are reset per run, so a new run counts from zero and a cancel from the last run
 		' does not stop it.
@@ -100,7 +113,7 @@ Friend Class LoadTest
 		Dim threads As New ArrayList()
 		Dim i As Integer
 		' One worker per udThreads value; zero starts none and the run ends at once.
-		For i = 1 To CType(Me.udThreads.Value, Integer)
+		For i = 1 To m_threadCount
 			Dim start As New System.Threading.ThreadStart(AddressOf RunThread)
 			Dim trans As New System.Threading.Thread(start)
 
@@ -117,12 +130,14 @@ Friend Class LoadTest
 		Next
 
 		' final time
-		Timer1_Tick(Me, New System.EventArgs())
+		m_ui.Post(Sub(state)
+				Timer1_Tick(Me, New System.EventArgs())
 
-		m_running = False
-		btnDone.Enabled = True
-		btnGo.Enabled = True
-		btnCancel.Enabled = False
+				m_running = False
+				btnDone.Enabled = True
+				btnGo.Enabled = True
+				btnCancel.Enabled = False
+			End Sub, Nothing)
 	End Sub
 
 
@@ -131,13 +146,13 @@ Friend Class LoadTest
 		Dim resp As Response
 
 		Dim count As Integer
-		For count = 1 To CType(Me.udTransactions.Value, Integer)
+		For count = 1 To m_transactionCount
 			' see if we have been told to quit early
 			If m_cancel Then
 				Exit For
 			End If
 
-			trans = m_driver.createRequest(m_driver.comboTest.Text)
+			trans = m_driver.createRequest(m_test)
 			resp = trans.Process()
 
 			' increment number of transactions
