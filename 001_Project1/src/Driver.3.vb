@@ -81,7 +81,7 @@ Partial Friend Class Driver
         frmSettings.DefInstance.BIN = GetSetting("Dorvelio SDK", "vbDriver", "BIN", "000002")
         ' A card number used as a test default. The value read here is held in the settings form
         ' for the session.
-        frmSettings.DefInstance.CreditCardNumber = GetSetting("Dorvelio SDK", "vbDriver", "CreditCardNumber", "4012888888881")
+        frmSettings.DefInstance.CreditCardNumber = frmSettings.Unprotect(GetSetting("Dorvelio SDK", "vbDriver", "CreditCardNumber", "4012888888881"))
         frmSettings.DefInstance.EUDDBankSortCode = GetSetting("Dorvelio SDK", "vbDriver", "EUDDBankSortCode", "")
         frmSettings.DefInstance.ExpDate = GetSetting("Dorvelio SDK", "vbDriver", "ExpDate", "1206")
         frmSettings.DefInstance.MerchantID = GetSetting("Dorvelio SDK", "vbDriver", "MerchantID", "YOUR_MERCHANT_ID")
@@ -90,7 +90,7 @@ Partial Friend Class Driver
         frmSettings.DefInstance.OrderID = GetSetting("Dorvelio SDK", "vbDriver", "OrderID", 10000)
         frmSettings.DefInstance.ShippingRef = GetSetting("Dorvelio SDK", "vbDriver", "ShippingRef", "FEDEX WB12345678 Pri 1")
         frmSettings.DefInstance.TxRefNum = GetSetting("Dorvelio SDK", "vbDriver", "TxRefNum", "")
-        frmSettings.DefInstance.cardSecVal = GetSetting("Dorvelio SDK", "vbDriver", "CardSecVal", "")
+        frmSettings.DefInstance.cardSecVal = frmSettings.Unprotect(GetSetting("Dorvelio SDK", "vbDriver", "CardSecVal", ""))
         frmSettings.DefInstance.cardSecValInd = GetSetting("Dorvelio SDK", "vbDriver", "CardSecValInd", "")
         frmSettings.DefInstance.BillerReferenceNumber = GetSetting("Dorvelio SDK", "vbDriver", "BillerReferenceNumber", "")
         frmSettings.DefInstance.CheckDDA = GetSetting("Dorvelio SDK", "vbDriver", "CheckDDA", "896523658745")
@@ -192,7 +192,7 @@ Partial Friend Class Driver
         frmSettings.DefInstance.BMLCustomerTypeFlag = GetSetting("Dorvelio SDK", "vbDriver", "BMLCustomerTypeFlag", "")
         frmSettings.DefInstance.BMLItemCategory = GetSetting("Dorvelio SDK", "vbDriver", "BMLItemCategory", "")
         frmSettings.DefInstance.BMLCustomerBirthDate = GetSetting("Dorvelio SDK", "vbDriver", "BMLCustomerBirthDate", "")
-        frmSettings.DefInstance.BMLCustomerSSN = GetSetting("Dorvelio SDK", "vbDriver", "BMLCustomerSSN", "")
+        frmSettings.DefInstance.BMLCustomerSSN = frmSettings.Unprotect(GetSetting("Dorvelio SDK", "vbDriver", "BMLCustomerSSN", ""))
         frmSettings.DefInstance.BMLCustomerAnnualIncome = GetSetting("Dorvelio SDK", "vbDriver", "BMLCustomerAnnualIncome", "")
         frmSettings.DefInstance.BMLCustomerResidenceStatus = GetSetting("Dorvelio SDK", "vbDriver", "BMLCustomerResidenceStatus", "")
         frmSettings.DefInstance.BMLCustomerCheckingAccount = GetSetting("Dorvelio SDK", "vbDriver", "BMLCustomerCheckingAccount", "")

@@ -22,7 +22,7 @@ Partial Friend Class frmSettings
         SaveSetting("Dorvelio SDK", "vbDriver", "TransactionType", TransactionType)
         SaveSetting("Dorvelio SDK", "vbDriver", "TraceNumber", TraceNumber)
 		SaveSetting("Dorvelio SDK", "vbDriver", "Amount", Amount)
-		SaveSetting("Dorvelio SDK", "vbDriver", "CardSecVal", cardSecVal)
+		SaveSetting("Dorvelio SDK", "vbDriver", "CardSecVal", Protect(cardSecVal))
 		SaveSetting("Dorvelio SDK", "vbDriver", "CardSecValInd", cardSecValInd)
 		SaveSetting("Dorvelio SDK", "vbDriver", "AVSAddress1", AVSAddress1)
 		SaveSetting("Dorvelio SDK", "vbDriver", "AVSAddress2", AVSAddress2)
@@ -33,7 +33,7 @@ Partial Friend Class frmSettings
 		SaveSetting("Dorvelio SDK", "vbDriver", "AVSPhoneNum", AVSPhoneNum)
 		SaveSetting("Dorvelio SDK", "vbDriver", "AVSCountryCode", AVSCountryCode)
 		SaveSetting("Dorvelio SDK", "vbDriver", "BIN", BIN)
-		SaveSetting("Dorvelio SDK", "vbDriver", "CreditCardNumber", CreditCardNumber)
+		SaveSetting("Dorvelio SDK", "vbDriver", "CreditCardNumber", Protect(CreditCardNumber))
 		SaveSetting("Dorvelio SDK", "vbDriver", "EUDDBankSortCode", EUDDBankSortCode)
 		SaveSetting("Dorvelio SDK", "vbDriver", "ExpDate", ExpDate)
 		SaveSetting("Dorvelio SDK", "vbDriver", "MerchantID", MerchantID)
@@ -146,13 +146,33 @@ Partial Friend Class frmSettings
 		SaveSetting("Dorvelio SDK", "vbDriver", "BMLCustomerTypeFlag", BMLCustomerTypeFlag)
 		SaveSetting("Dorvelio SDK", "vbDriver", "BMLItemCategory", BMLItemCategory)
 		SaveSetting("Dorvelio SDK", "vbDriver", "BMLCustomerBirthDate", BMLCustomerBirthDate)
-		SaveSetting("Dorvelio SDK", "vbDriver", "BMLCustomerSSN", BMLCustomerSSN)
+		SaveSetting("Dorvelio SDK", "vbDriver", "BMLCustomerSSN", Protect(BMLCustomerSSN))
 		SaveSetting("Dorvelio SDK", "vbDriver", "BMLCustomerAnnualIncome", BMLCustomerAnnualIncome)
 		SaveSetting("Dorvelio SDK", "vbDriver", "BMLCustomerResidenceStatus", BMLCustomerResidenceStatus)
 		SaveSetting("Dorvelio SDK", "vbDriver", "BMLCustomerCheckingAccount", BMLCustomerCheckingAccount)
 		SaveSetting("Dorvelio SDK", "vbDriver", "BMLCustomerSavingsAccount", BMLCustomerSavingsAccount)
 		SaveSetting("Dorvelio SDK", "vbDriver", "BMLProductDeliveryType", BMLProductDeliveryType)
 	End Sub
+	''' <summary>
+	''' The card number, card security value and SSN are saved through this: encrypted for the
+	''' current user (DPAPI), so the settings store never holds them as plain text.
+	''' </summary>
+	Friend Shared Function Protect(ByVal value As String) As String
+		Return Convert.ToBase64String(ProtectedData.Protect(Encoding.UTF8.GetBytes(value), Nothing, DataProtectionScope.CurrentUser))
+	End Function
+	''' <summary>
+	''' Reads back a value saved by Protect. A default, or a value saved as plain text before, is
+	''' returned as it is.
+	''' </summary>
+	Friend Shared Function Unprotect(ByVal stored As String) As String
+		Try
+			Return Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(stored), Nothing, DataProtectionScope.CurrentUser))
+		Catch ex As FormatException
+			Return stored
+		Catch ex As CryptographicException
+			Return stored
+		End Try
+	End Function
 	Public Function Registry_Load() As Boolean
 	End Function
 	Private Sub Text1_Change()

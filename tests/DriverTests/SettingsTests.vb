@@ -62,11 +62,18 @@ Public Class SettingsTests
                           f.txtCurrencyExp.Text = "3"
                           f.txtCustomerRefNum.Text = "CUST77"
                           f.chbAutoIncrementOrderID.Checked = True
+                          f.txtCardSecVal.Text = "123"
+                          f.txtBMLCustomerSSN.Text = "078051120"
                           f.OKButton.PerformClick()
                       End Sub)
         Go(d, "Credit Card Authorization")
         ' Saved as Driver_Closed saves before it ends the program.
         frmSettings.DefInstance.Registry_Save()
+        Assert.NotEqual("123", GetSetting("Dorvelio SDK", "vbDriver", "CardSecVal"))
+        Assert.NotEqual("078051120", GetSetting("Dorvelio SDK", "vbDriver", "BMLCustomerSSN"))
+        Assert.NotEqual("4012888888881", GetSetting("Dorvelio SDK", "vbDriver", "CreditCardNumber"))
+        ' A card number saved as plain text before is still read.
+        SaveSetting("Dorvelio SDK", "vbDriver", "CreditCardNumber", "4111111111111111")
 
         d = StartDriver()
         InSettings(d, Sub(f)
@@ -75,6 +82,9 @@ Public Class SettingsTests
                           Assert.Equal("CUST77", f.txtCustomerRefNum.Text)
                           Assert.True(f.chbAutoIncrementOrderID.Checked)
                           Assert.Equal("10001", f.txtOrderID.Text)
+                          Assert.Equal("123", f.txtCardSecVal.Text)
+                          Assert.Equal("078051120", f.txtBMLCustomerSSN.Text)
+                          Assert.Equal("4111111111111111", f.txtAccountNum.Text)
                       End Sub)
     End Sub
 End Class
