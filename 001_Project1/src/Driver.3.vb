@@ -221,9 +221,11 @@ Partial Friend Class Driver
 
     Private Sub btnLoadTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadTest.Click
         ' The load-test form gets this form as a constructor argument. It is shown modally with
-        ' this form as owner, so this handler does not return until that dialog is closed.
+        ' this form as owner, so this handler does not return until that dialog is closed; then
+        ' it is disposed.
         Dim f As New LoadTest(Me)
         f.ShowDialog(Me)
+        f.Dispose()
     End Sub
 
     Private Sub Driver_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
