@@ -115,10 +115,10 @@ Friend Class LoadTest
 		' One worker per udThreads value; zero starts none and the run ends at once.
 		For i = 1 To m_threadCount
 			Dim start As New System.Threading.ThreadStart(AddressOf RunThread)
-			Dim trans As New System.Threading.Thread(start)
+			Dim worker As New System.Threading.Thread(start)
 
-			threads.Add(trans)
-			trans.Start()
+			threads.Add(worker)
+			worker.Start()
 		Next
 
 		' wait for them all to finish

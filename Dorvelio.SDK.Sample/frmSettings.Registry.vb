@@ -198,17 +198,17 @@ Partial Friend Class frmSettings
 		End Sub
 		
 		
-		Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtProductCode1.TextChanged
+		Private Sub txtProductCode1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtProductCode1.TextChanged
 			
 		End Sub
 		
 		
-		Private Sub TextBox2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtQuantity1.TextChanged
+		Private Sub txtQuantity1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtQuantity1.TextChanged
 			
 		End Sub
 		
 		
-		Private Sub TextBox3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUOM1.TextChanged
+		Private Sub txtUOM1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUOM1.TextChanged
 			
 		End Sub
 End Class

@@ -22,7 +22,7 @@ Partial Friend Class Driver
     Public WithEvents txtAuthStatus As System.Windows.Forms.TextBox
     Public WithEvents txtFailedAccountNumber As System.Windows.Forms.TextBox
     Public WithEvents txtRedeemedAmount As System.Windows.Forms.TextBox
-    Public WithEvents txtAcountBalance As System.Windows.Forms.TextBox
+    Public WithEvents txtAccountBalance As System.Windows.Forms.TextBox
     Public WithEvents txtCustomerRefNum As System.Windows.Forms.TextBox
     Public WithEvents txtProfileAction As System.Windows.Forms.TextBox
     Public WithEvents txtProfileProcStatus As System.Windows.Forms.TextBox
@@ -37,7 +37,7 @@ Partial Friend Class Driver
     Public WithEvents frameLine As System.Windows.Forms.GroupBox
     Public WithEvents lblAutoAuthStatus As System.Windows.Forms.Label
     Public WithEvents lblAutoAuth As System.Windows.Forms.Label
-    Public WithEvents lblRedeemedAccount As System.Windows.Forms.Label
+    Public WithEvents lblRedeemedAmount As System.Windows.Forms.Label
     Public WithEvents lblBatchFailedAccountNumber As System.Windows.Forms.Label
     Public WithEvents lblAccountBalance As System.Windows.Forms.Label
     Public WithEvents lblStatusMessage As System.Windows.Forms.Label
@@ -107,7 +107,7 @@ Partial Friend Class Driver
             Case "Batch Settlement"
                 createRequest = createBatchSettlement()
             Case "Profile CRUD"
-                createRequest = createProfileInfomation()
+                createRequest = createProfileInformation()
             Case "FlexCache StandAlone Request"
                 createRequest = createFlexCacheStandAlone()
             Case "FlexCache Batch Request"
@@ -454,7 +454,7 @@ Partial Friend Class Driver
         createBatchSettlement = trans
     End Function
 
-    Private Function createProfileInfomation() As Dorvelio.Transaction
+    Private Function createProfileInformation() As Dorvelio.Transaction
         Dim trans As New Dorvelio.Transaction("Profile")
         With frmSettings.DefInstance
             trans("MerchantID") = .MerchantID
@@ -469,7 +469,7 @@ Partial Friend Class Driver
             trans("Email") = .Email
             trans("Phone") = .Phone
         End With
-        createProfileInfomation = trans
+        createProfileInformation = trans
     End Function
 
     Private Function createMoto() As Dorvelio.Transaction
@@ -611,7 +611,7 @@ Partial Friend Class Driver
 			txtMCRecurringAdviceCode.Text = ""
 			txtRedeemedAmount.Text = ""
 			txtFailedAccountNumber.Text = ""
-			txtAcountBalance.Text = ""
+			txtAccountBalance.Text = ""
 			txtAuthApproved.Text = ""
 			txtAuthTxRef.Text = ""
 			txtAutoAuthFlexRequestedAmt.Text = ""
@@ -669,7 +669,7 @@ Partial Friend Class Driver
             If comboTest.Text = "FlexCache StandAlone Request" Or comboTest.Text = "Void" Or comboTest.Text = "FlexCache Batch Request" Or comboTest.Text = "FlexCache Mark For Capture" Then
                 txtRedeemedAmount.Text = myResponse("FlexRedeemedAmt")
                 txtFailedAccountNumber.Text = myResponse("BatchFailedAcctNum")
-                txtAcountBalance.Text = myResponse("FlexAcctBalance")
+                txtAccountBalance.Text = myResponse("FlexAcctBalance")
             End If
 
             ' Relies on txtCardType having been filled from this response above. Auto-auth fields

@@ -33,10 +33,10 @@ Partial Friend Class Driver
 		Me.frameLine = New System.Windows.Forms.GroupBox
 		Me.txtFailedAccountNumber = New System.Windows.Forms.TextBox
 		Me.txtRedeemedAmount = New System.Windows.Forms.TextBox
-		Me.txtAcountBalance = New System.Windows.Forms.TextBox
+		Me.txtAccountBalance = New System.Windows.Forms.TextBox
 		Me.lblAutoAuthStatus = New System.Windows.Forms.Label
 		Me.lblAutoAuth = New System.Windows.Forms.Label
-		Me.lblRedeemedAccount = New System.Windows.Forms.Label
+		Me.lblRedeemedAmount = New System.Windows.Forms.Label
 		Me.lblBatchFailedAccountNumber = New System.Windows.Forms.Label
 		Me.lblAccountBalance = New System.Windows.Forms.Label
 		Me.lblStatusMessage = New System.Windows.Forms.Label
@@ -336,10 +336,10 @@ Partial Friend Class Driver
 		Me.frameFlexCacheResults.Controls.Add(Me.frameLine)
 		Me.frameFlexCacheResults.Controls.Add(Me.txtFailedAccountNumber)
 		Me.frameFlexCacheResults.Controls.Add(Me.txtRedeemedAmount)
-		Me.frameFlexCacheResults.Controls.Add(Me.txtAcountBalance)
+		Me.frameFlexCacheResults.Controls.Add(Me.txtAccountBalance)
 		Me.frameFlexCacheResults.Controls.Add(Me.lblAutoAuthStatus)
 		Me.frameFlexCacheResults.Controls.Add(Me.lblAutoAuth)
-		Me.frameFlexCacheResults.Controls.Add(Me.lblRedeemedAccount)
+		Me.frameFlexCacheResults.Controls.Add(Me.lblRedeemedAmount)
 		Me.frameFlexCacheResults.Controls.Add(Me.lblBatchFailedAccountNumber)
 		Me.frameFlexCacheResults.Controls.Add(Me.lblAccountBalance)
 		Me.frameFlexCacheResults.Controls.Add(Me.lblStatusMessage)
@@ -448,21 +448,21 @@ Partial Friend Class Driver
 		Me.txtRedeemedAmount.TabIndex = 46
 		Me.txtRedeemedAmount.Text = ""
 		'
-		'txtAcountBalance
+		'txtAccountBalance
 		'
-		Me.txtAcountBalance.AcceptsReturn = True
-		Me.txtAcountBalance.AutoSize = False
-		Me.txtAcountBalance.BackColor = System.Drawing.SystemColors.Window
-		Me.txtAcountBalance.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.txtAcountBalance.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.txtAcountBalance.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtAcountBalance.Location = New System.Drawing.Point(120, 48)
-		Me.txtAcountBalance.MaxLength = 0
-		Me.txtAcountBalance.Name = "txtAcountBalance"
-		Me.txtAcountBalance.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.txtAcountBalance.Size = New System.Drawing.Size(73, 19)
-		Me.txtAcountBalance.TabIndex = 45
-		Me.txtAcountBalance.Text = ""
+		Me.txtAccountBalance.AcceptsReturn = True
+		Me.txtAccountBalance.AutoSize = False
+		Me.txtAccountBalance.BackColor = System.Drawing.SystemColors.Window
+		Me.txtAccountBalance.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.txtAccountBalance.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.txtAccountBalance.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.txtAccountBalance.Location = New System.Drawing.Point(120, 48)
+		Me.txtAccountBalance.MaxLength = 0
+		Me.txtAccountBalance.Name = "txtAccountBalance"
+		Me.txtAccountBalance.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.txtAccountBalance.Size = New System.Drawing.Size(73, 19)
+		Me.txtAccountBalance.TabIndex = 45
+		Me.txtAccountBalance.Text = ""
 		'
 		'lblAutoAuthStatus
 		'
@@ -490,18 +490,18 @@ Partial Friend Class Driver
 		Me.lblAutoAuth.TabIndex = 49
 		Me.lblAutoAuth.Text = "Auto Authorization"
 		'
-		'lblRedeemedAccount
+		'lblRedeemedAmount
 		'
-		Me.lblRedeemedAccount.BackColor = System.Drawing.SystemColors.Control
-		Me.lblRedeemedAccount.Cursor = System.Windows.Forms.Cursors.Default
-		Me.lblRedeemedAccount.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.lblRedeemedAccount.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.lblRedeemedAccount.Location = New System.Drawing.Point(16, 24)
-		Me.lblRedeemedAccount.Name = "lblRedeemedAccount"
-		Me.lblRedeemedAccount.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.lblRedeemedAccount.Size = New System.Drawing.Size(104, 17)
-		Me.lblRedeemedAccount.TabIndex = 44
-		Me.lblRedeemedAccount.Text = "Redeemed Amount"
+		Me.lblRedeemedAmount.BackColor = System.Drawing.SystemColors.Control
+		Me.lblRedeemedAmount.Cursor = System.Windows.Forms.Cursors.Default
+		Me.lblRedeemedAmount.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.lblRedeemedAmount.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.lblRedeemedAmount.Location = New System.Drawing.Point(16, 24)
+		Me.lblRedeemedAmount.Name = "lblRedeemedAmount"
+		Me.lblRedeemedAmount.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.lblRedeemedAmount.Size = New System.Drawing.Size(104, 17)
+		Me.lblRedeemedAmount.TabIndex = 44
+		Me.lblRedeemedAmount.Text = "Redeemed Amount"
 		'
 		'lblBatchFailedAccountNumber
 		'

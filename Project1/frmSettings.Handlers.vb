@@ -28,35 +28,35 @@ Partial Friend Class frmSettings
 	
 	
 	''' <summary>
-	''' Copies every field back into the stored settings, then saves. Only a CheckState of exactly 1
-	''' (Checked) counts as True; Indeterminate (2) becomes False.
+	''' Copies every field back into the stored settings, then saves. Only CheckState.Checked counts
+	''' as True; Indeterminate becomes False.
 	''' </summary>
 	Public Sub ApplyButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ApplyButton.Click
-		If chbUseTransactionType.CheckState = 1 Then
+		If chbUseTransactionType.CheckState = CheckState.Checked Then
 			useTransactionType = True
 		Else
 			useTransactionType = False
 		End If
         
-		If chbUseCurrencyCode.CheckState = 1 Then
+		If chbUseCurrencyCode.CheckState = CheckState.Checked Then
 			useCurrencyCode = True
 		Else
 			useCurrencyCode = False
 		End If
         
-		If chbUseRetry.CheckState = 1 Then
+		If chbUseRetry.CheckState = CheckState.Checked Then
 			useRetry = True
 		Else
 			useRetry = False
 		End If
         
-		If chbSendPC2ForCapture.CheckState = 1 Then
+		If chbSendPC2ForCapture.CheckState = CheckState.Checked Then
 			SendPC2ForCapture = True
 		Else
 			SendPC2ForCapture = False
 		End If
         
-		If chbAutoIncrementOrderID.CheckState = 1 Then
+		If chbAutoIncrementOrderID.CheckState = CheckState.Checked Then
 			AutoIncrementOrderID = True
 		Else
 			AutoIncrementOrderID = False
@@ -348,33 +348,33 @@ Partial Friend Class frmSettings
 		txtCurrencyExp.Text = currencyExp
 		txtTerminalID.Text = TerminalID
 		If useTransactionType Then
-			chbUseTransactionType.CheckState = 1
+			chbUseTransactionType.CheckState = CheckState.Checked
 		Else
-			chbUseTransactionType.CheckState = 0
+			chbUseTransactionType.CheckState = CheckState.Unchecked
 		End If
         
 		If useCurrencyCode Then
-			chbUseCurrencyCode.CheckState = 1
+			chbUseCurrencyCode.CheckState = CheckState.Checked
 		Else
-			chbUseCurrencyCode.CheckState = 0
+			chbUseCurrencyCode.CheckState = CheckState.Unchecked
 		End If
         
 		If useRetry Then
-			chbUseRetry.CheckState = 1
+			chbUseRetry.CheckState = CheckState.Checked
 		Else
-			chbUseRetry.CheckState = 0
+			chbUseRetry.CheckState = CheckState.Unchecked
 		End If
         
 		If SendPC2ForCapture Then
-			chbSendPC2ForCapture.CheckState = 1
+			chbSendPC2ForCapture.CheckState = CheckState.Checked
 		Else
-			chbSendPC2ForCapture.CheckState = 0
+			chbSendPC2ForCapture.CheckState = CheckState.Unchecked
 		End If
         
 		If AutoIncrementOrderID Then
-			chbAutoIncrementOrderID.CheckState = 1
+			chbAutoIncrementOrderID.CheckState = CheckState.Checked
 		Else
-			chbAutoIncrementOrderID.CheckState = 0
+			chbAutoIncrementOrderID.CheckState = CheckState.Unchecked
 		End If
 		txtMerchantID.Text = MerchantID
 		txtBIN.Text = BIN

@@ -16,12 +16,12 @@ Public Class FlexCacheTests
     Public Sub ActivateThenRedemptionShowsTheRedeemedAmountAndTheBalanceLeft()
         Dim d As Driver = OpenDriver()
         Flex(d, "7000000000000001", "Activate", "5000")
-        Assert.Equal("5000", d.txtAcountBalance.Text)
+        Assert.Equal("5000", d.txtAccountBalance.Text)
         Assert.Equal("FC", d.txtCardType.Text)
         Flex(d, "7000000000000001", "Redemption", "1200")
         Assert.Equal("True", d.txtApproved.Text)
         Assert.Equal("1200", d.txtRedeemedAmount.Text)
-        Assert.Equal("3800", d.txtAcountBalance.Text)
+        Assert.Equal("3800", d.txtAccountBalance.Text)
     End Sub
 
     <Fact>
@@ -34,7 +34,7 @@ Public Class FlexCacheTests
         Flex(d, "7000000000000002", "Redemption", "2500", "Y")
         Assert.Equal("True", d.txtGood.Text)
         Assert.Equal("1000", d.txtRedeemedAmount.Text)
-        Assert.Equal("0", d.txtAcountBalance.Text)
+        Assert.Equal("0", d.txtAccountBalance.Text)
     End Sub
 
     <Fact>
@@ -50,7 +50,7 @@ Public Class FlexCacheTests
         Assert.Equal("True", d.txtGood.Text)
         Assert.Equal("7000000000000011", d.txtFailedAccountNumber.Text)
         Flex(d, "7000000000000012", "BalanceInquiry", "0")
-        Assert.Equal("500", d.txtAcountBalance.Text)
+        Assert.Equal("500", d.txtAccountBalance.Text)
     End Sub
 
     <Fact>
