@@ -324,8 +324,7 @@ Partial Friend Class Driver
     End Function
 
     Private Function createVoid() As Dorvelio.Transaction
-        Dim trans As Dorvelio.Transaction = newRef("Void")
-        createVoid = trans
+        createVoid = newRef("Void")
     End Function
 
     Private Function createPartialVoid() As Dorvelio.Transaction
@@ -584,8 +583,7 @@ Partial Friend Class Driver
     End Function
 
     Private Function createFlexCacheVoid() As Dorvelio.Transaction
-        Dim trans As Dorvelio.Transaction = newRef("FlexCacheVoid")
-        createFlexCacheVoid = trans
+        createFlexCacheVoid = newRef("FlexCacheVoid")
     End Function
 	
 	Private Sub btnGo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnGo.Click
